@@ -64,7 +64,7 @@ Partial Public Class Form1
 
 
     Public Function IsSqlServerOnline() As Boolean
-        Dim connectionString As String = "Data Source=db.example\SQLEXPRESS;Initial Catalog=IT-Save;User ID=sa;Password=YOUR_PASSWORD;"
+        Dim connectionString As String = My.Settings.IT_SaveConnectionString
 
         Using sqlConnection As New SqlConnection(connectionString)
             Try
@@ -210,9 +210,7 @@ Partial Public Class Form1
             SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, tempPath, 1 Or 2)
             ' حذف الصورة المؤقتة بعد تغيير الخلفية إذا لزم الأمر
             IO.File.Delete(tempPath)
-            Me.Hide()
         End If
-        Me.Hide()
 
     End Sub
     Private Sub CheckForUpdates()
