@@ -174,6 +174,7 @@ Partial Public Class Form1
             ' GetGpuInfo writes only to the box passed in, so the result lands in this form's
             ' vgaInfoTextBox.
             myForm.GetGpuInfo(vgaInfoTextBox)
+            myForm.Dispose()
         Catch ex As Exception
             MessageBox.Show("حدث خطأ: " & ex.Message, "خطأ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -444,6 +445,7 @@ Partial Public Class Form1
         ' إحضار معلومات VGA
         Dim myForm As New Form1
         myForm.GetGpuInfo(vgaInfoTextBox)
+        myForm.Dispose()
     End Sub
 
     ''' <summary>
