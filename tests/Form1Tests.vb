@@ -1,0 +1,80 @@
+Imports System.Globalization
+Imports System.Threading
+
+Public Class Form1Tests
+    Implements IDisposable
+
+    Public Sub New()
+        UseUnreachableDatabase()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Environment.SetEnvironmentVariable("WMI_REPOSITORY", Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsTheVersionAndRetriesWhenTheDatabaseIsOffline()
+        Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
+            ShowAndSettle(form)
+
+            Assert.Equal("V 1.0.0.0", form.Label29.Text)
+            Assert.True(form.Timer2.Enabled)
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadReadsTheHardwareIntoTheBoxes()
+        Environment.SetEnvironmentVariable("WMI_REPOSITORY", DataFile("wmi-two-disks.txt"))
+        Dim nl As String = Environment.NewLine
+        Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
+            ShowAndSettle(form)
+
+            Assert.Equal("TestMaker Book 15", form.LaptopBTextBox.Text)
+            Assert.Equal("Test CPU 8-Core", form.CPUTextBox.Text)
+            Assert.Equal("12 GB", form.RamTextBox.Text)
+            Assert.Equal("Disk One | 238.47 GB" & nl & "Disk Two | 931.51 GB" & nl, form.HardTextBox.Text)
+            Assert.Equal("TEST-SERIAL-1", form.SerialLaptop.Text)
+            Assert.Equal(" ChannelA-DIMM0 | RAM-SN-A" & nl & " ChannelB-DIMM0 | RAM-SN-B" & nl, form.SerialRam.Text)
+            Assert.Equal("DISK-SN-1" & nl & "USBSTOR\DISK&VEN_TEST\0002" & nl, form.SerialHard.Text)
+            Assert.Equal("CPU-ID-1" & nl, form.SerialCPU.Text)
+            Assert.Equal(Environment.MachineName, form.LaptopNameText.Text)
+            Assert.Equal(Environment.UserName, form.UserNameText.Text)
+            Assert.Contains("Generic LTE Modem", form.WWantextbox1.Text)
+            Assert.DoesNotContain("Ethernet", form.WWantextbox1.Text)
+            Assert.StartsWith("Count Vga: 2" & nl, form.vgaInfoTextBox.Text)
+            Assert.Contains("VGA Name: Test Discrete Graphics" & nl & "Size (VRAM): 4 GB", form.vgaInfoTextBox.Text)
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithoutMobileBroadbandTheWwanBoxSaysNo()
+        Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
+            ShowAndSettle(form)
+
+            Assert.Equal("No", form.WWantextbox1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DayCountShowsTheDaysSinceTheLastCheck()
+        ' The program reads its dates with the laptop's own culture, which is day-first.
+        Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-GB")
+        Try
+            Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
+                ShowAndSettle(form)
+                form.LastCheckDateTextBox.Text = DateTime.Today.AddDays(-3).ToString("dd/MM/yyyy")
+
+                form.Button14.PerformClick()
+
+                Assert.Equal("3", form.DateCount.Text)
+                Assert.Equal(DateTime.Today.ToString("dd/MM/yyyy"), form.Label28.Text)
+                Assert.Empty(boxes.Shown)
+            End Using
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,56 @@
+Imports System.Reflection
+
+''' <summary>
+''' Closes every message box that the code under test opens on this thread, keeping the
+''' caption and text of each, so that no test is left waiting on a modal dialog.
+''' </summary>
+Public NotInheritable Class MessageBoxCloser
+    Implements IDisposable
+
+    Private ReadOnly ticker As New Timer With {.Interval = 50}
+    Public ReadOnly Shown As New List(Of String)
+
+    Public Sub New()
+        AddHandler ticker.Tick, AddressOf CloseMessageBoxes
+        ticker.Start()
+    End Sub
+
+    Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If box.GetType().Name = "MessageBoxForm" Then
+                Dim text As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                Shown.Add(box.Text & ": " & CStr(text.GetValue(box)))
+                box.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ticker.Dispose()
+    End Sub
+End Class
+
+Public Module TestPlaces
+    ''' <summary>A file of tests/data, copied beside the test assembly.</summary>
+    Public Function DataFile(name As String) As String
+        Return Path.Combine(Path.GetDirectoryName(GetType(TestPlaces).Assembly.Location), "data", name)
+    End Function
+
+    ''' <summary>A new empty folder under the system's temporary folder.</summary>
+    Public Function NewFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "it-save-tests-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    ''' <summary>Points the program's connection at a port on this machine where nothing listens.</summary>
+    Public Sub UseUnreachableDatabase()
+        IT_Save.My.MySettings.Default("IT_SaveConnectionString") = "Data Source=127.0.0.1,1;Initial Catalog=IT-Save;User ID=sa;Password=local;Connect Timeout=1"
+    End Sub
+
+    ''' <summary>Shows the form, which runs its Load handler, and lets it handle its messages.</summary>
+    Public Sub ShowAndSettle(form As Form)
+        form.Show()
+        Application.DoEvents()
+    End Sub
+End Module
