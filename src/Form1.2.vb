@@ -128,7 +128,7 @@ Partial Public Class Form1
                     BackGroundTextBox3.Text = "No"
                     SendTextBox4.Text = "No"
 
-                    Me.Validate()
+                    Me.ValidateChildren()
                     Me.LaptopsBindingSource.EndEdit()
                     Me.TableAdapterManager.UpdateAll(Me._IT_SaveDataSet)
                 Else
@@ -180,12 +180,12 @@ Partial Public Class Form1
                         WwanBox7.Text = WWantextbox1.Text
 
 
-                        Me.Validate()
+                        Me.ValidateChildren()
                         Me.LaptopCheckBindingSource1.EndEdit()
                         Me.TableAdapterManager1.UpdateAll(Me._IT_SaveDataSet1)
 
                         LastCheckDateTextBox.Text = DateTime.Today.ToString("dd/MM/yyyy")
-                        Me.Validate()
+                        Me.ValidateChildren()
                         Me.LaptopsBindingSource.EndEdit()
                         Me.TableAdapterManager.UpdateAll(Me._IT_SaveDataSet)
 

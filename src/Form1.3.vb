@@ -232,11 +232,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Validate commits the focused control's edit, EndEdit pushes the row into the DataSet, and
-    ''' only then does UpdateAll write it; a different order would leave the last edit unsaved.
+    ''' ValidateChildren commits the bound boxes' edits, EndEdit pushes the row into the DataSet,
+    ''' and only then does UpdateAll write it; a different order would leave the last edit unsaved.
     ''' </summary>
     Private Sub LaptopsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles LaptopsBindingNavigatorSaveItem.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.LaptopsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._IT_SaveDataSet)
 
@@ -246,7 +246,7 @@ Partial Public Class Form1
     ''' Same save order for the check records, which use their own DataSet and manager pair.
     ''' </summary>
     Private Sub LaptopCheckBindingNavigatorSaveItem1_Click(sender As Object, e As EventArgs) Handles LaptopCheckBindingNavigatorSaveItem1.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.LaptopCheckBindingSource1.EndEdit()
         Me.TableAdapterManager1.UpdateAll(Me._IT_SaveDataSet1)
 
