@@ -1,21 +1,27 @@
 #!/usr/bin/env bash
 # Builds IT-Save and starts it under Mono with the stand-ins named in README.md, on an Xvfb
 # display of its own when there is none. Returns when the last copy of the program has ended
-# (the program restarts itself as a new process).
+# (the program restarts itself as a new process), and then stops the stand-ins.
 set -eu
 cd "$(dirname "$0")"
 dotnet build src/ITSave.vbproj -c Release -nologo -v q
+dotnet build stubs/SqlServer/SqlServer.vbproj -c Release -nologo -v q
 program="$PWD/src/bin/Release/net48/IT-Save.exe"
+helpers=()
+trap 'kill ${helpers[@]+"${helpers[@]}"} 2>/dev/null' EXIT
 
 if [ -z "${DISPLAY:-}" ]; then
     display=90
     while [ -e "/tmp/.X11-unix/X$display" ]; do display=$((display + 1)); done
     Xvfb ":$display" -screen 0 1280x800x24 -nolisten tcp &
-    xvfb=$!
-    trap 'kill $xvfb' EXIT
+    helpers+=($!)
     export DISPLAY=":$display"
-    sleep 1
 fi
 
+# SQL Server stand-in on the port that IT-Save.exe.config names.
+mono stubs/SqlServer/bin/Release/net48/SqlServer.exe 14330 "$PWD/IT-Save.db" src/IT-Save.sql &
+helpers+=($!)
+sleep 1
+
 mono "$program" "$@"
-while pgrep -f "mono $program" >/dev/null; do sleep 2; done
+while pgrep -f -- "$program" >/dev/null; do sleep 2; done

@@ -54,3 +54,33 @@ Public Module TestPlaces
         Application.DoEvents()
     End Sub
 End Module
+
+''' <summary>
+''' The SQL Server stand-in on a free port of this machine, with a new database file, and the
+''' program's connection pointed at it until Dispose stops it.
+''' </summary>
+Public NotInheritable Class SqlServerStandIn
+    Implements IDisposable
+
+    Private ReadOnly folder As String = NewFolder()
+    Private ReadOnly server As Process
+
+    Public Sub New()
+        Dim finder As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        finder.Start()
+        Dim port As Integer = CType(finder.LocalEndpoint, Net.IPEndPoint).Port
+        finder.Stop()
+        Dim here As String = Path.GetDirectoryName(GetType(SqlServerStandIn).Assembly.Location)
+        server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""",
+            Path.Combine(here, "SqlServer.exe"), port, Path.Combine(folder, "IT-Save.db"), Path.Combine(here, "IT-Save.sql"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True})
+        server.StandardOutput.ReadLine()
+        IT_Save.My.MySettings.Default("IT_SaveConnectionString") = "Data Source=127.0.0.1," & port & ";Initial Catalog=IT-Save;User ID=sa;Password=local;Connect Timeout=2"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not server.HasExited Then server.Kill()
+        server.WaitForExit()
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
+    End Sub
+End Class
