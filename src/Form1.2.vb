@@ -215,8 +215,8 @@ Partial Public Class Form1
     End Sub
     Private Sub CheckForUpdates()
         Try
-            Dim versionUrl As String = "https://pastebin.com/raw/gkXYbVhZ"
-            Dim updateUrlPastebinUrl As String = "https://pastebin.com/raw/WJp68P4S"
+            Dim versionUrl As String = My.Settings.versionUrl
+            Dim updateUrlPastebinUrl As String = My.Settings.updateUrlPastebinUrl
             Dim updateFilePath As String = Path.Combine(Application.StartupPath, "IT-Save_new.exe")
 
             Using webClient As New System.Net.WebClient()

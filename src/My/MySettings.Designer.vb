@@ -121,6 +121,24 @@ Partial Friend NotInheritable Class MySettings
             Me("EmployeeDepartment") = value
         End Set
     End Property
+    
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Configuration.DefaultSettingValueAttribute("https://pastebin.com/raw/gkXYbVhZ")>  _
+    Public ReadOnly Property versionUrl() As String
+        Get
+            Return CType(Me("versionUrl"),String)
+        End Get
+    End Property
+    
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Configuration.DefaultSettingValueAttribute("https://pastebin.com/raw/WJp68P4S")>  _
+    Public ReadOnly Property updateUrlPastebinUrl() As String
+        Get
+            Return CType(Me("updateUrlPastebinUrl"),String)
+        End Get
+    End Property
 End Class
 End Namespace
 
