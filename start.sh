@@ -21,6 +21,9 @@ fi
 # SQL Server stand-in on the port that IT-Save.exe.config names.
 mono stubs/SqlServer/bin/Release/net48/SqlServer.exe 14330 "$PWD/IT-Save.db" src/IT-Save.sql &
 helpers+=($!)
+# Update server on the port that IT-Save.exe.config names.
+python3 -m http.server --bind 127.0.0.1 14331 --directory update-server >/dev/null 2>&1 &
+helpers+=($!)
 sleep 1
 
 mono "$program" "$@"
