@@ -43,6 +43,14 @@ Public Module TestPlaces
         Return folder
     End Function
 
+    ''' <summary>A port on this machine where nothing listens yet.</summary>
+    Public Function FreePort() As Integer
+        Dim finder As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        finder.Start()
+        FreePort = CType(finder.LocalEndpoint, Net.IPEndPoint).Port
+        finder.Stop()
+    End Function
+
     ''' <summary>Points the program's connection at a port on this machine where nothing listens.</summary>
     Public Sub UseUnreachableDatabase()
         IT_Save.My.MySettings.Default("IT_SaveConnectionString") = "Data Source=127.0.0.1,1;Initial Catalog=IT-Save;User ID=sa;Password=local;Connect Timeout=1"
@@ -66,10 +74,7 @@ Public NotInheritable Class SqlServerStandIn
     Private ReadOnly server As Process
 
     Public Sub New()
-        Dim finder As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        finder.Start()
-        Dim port As Integer = CType(finder.LocalEndpoint, Net.IPEndPoint).Port
-        finder.Stop()
+        Dim port As Integer = FreePort()
         Dim here As String = Path.GetDirectoryName(GetType(SqlServerStandIn).Assembly.Location)
         server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""",
             Path.Combine(here, "SqlServer.exe"), port, Path.Combine(folder, "IT-Save.db"), Path.Combine(here, "IT-Save.sql"))) With {
@@ -82,5 +87,44 @@ Public NotInheritable Class SqlServerStandIn
         If Not server.HasExited Then server.Kill()
         server.WaitForExit()
         If Directory.Exists(folder) Then Directory.Delete(folder, True)
+    End Sub
+End Class
+
+''' <summary>
+''' The update server: a folder of this test's served over HTTP on this machine by Python, with
+''' the program's two update addresses pointed at its version and link files.
+''' </summary>
+Public NotInheritable Class UpdateServer
+    Implements IDisposable
+
+    Public ReadOnly Folder As String = NewFolder()
+    Public ReadOnly Address As String
+    Private ReadOnly server As Process
+
+    Public Sub New(version As String, link As String)
+        Dim port As Integer = FreePort()
+        Address = "http://127.0.0.1:" & port & "/"
+        File.WriteAllText(Path.Combine(Folder, "version.txt"), version)
+        File.WriteAllText(Path.Combine(Folder, "link.txt"), link)
+        server = Process.Start(New ProcessStartInfo("python3", "-m http.server --bind 127.0.0.1 " & port & " --directory """ & Folder & """") With {
+            .UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
+        Dim deadline As DateTime = DateTime.Now.AddSeconds(10)
+        Do
+            Try
+                Using probe As New Net.Sockets.TcpClient("127.0.0.1", port)
+                End Using
+                Exit Do
+            Catch ex As Net.Sockets.SocketException When DateTime.Now < deadline
+                Threading.Thread.Sleep(100)
+            End Try
+        Loop
+        IT_Save.My.MySettings.Default("versionUrl") = Address & "version.txt"
+        IT_Save.My.MySettings.Default("updateUrlPastebinUrl") = Address & "link.txt"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not server.HasExited Then server.Kill()
+        server.WaitForExit()
+        Directory.Delete(Folder, True)
     End Sub
 End Class
