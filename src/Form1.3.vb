@@ -304,7 +304,7 @@ Partial Public Class Form1
         My.Settings.Save()
 
         ' Path of the running executable, used to start a new copy of it.
-        Dim AppPath As String = System.Diagnostics.Process.GetCurrentProcess.MainModule.FileName
+        Dim AppPath As String = Application.ExecutablePath
 
         ' The new copy starts before this one closes; if Start throws, this instance stays open.
         Try
@@ -312,7 +312,7 @@ Partial Public Class Form1
             System.Diagnostics.Process.Start(AppPath)
 
             ' إغلاق التطبيق الحالي
-            Me.Close()
+            Application.Exit()
         Catch ex As Exception
             MessageBox.Show("حدث خطأ عند إعادة تشغيل البرنامج: " & ex.Message, "خطأ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -346,14 +346,14 @@ Partial Public Class Form1
     ''' Restarts the program the same way as the reset menu, without clearing any settings.
     ''' </summary>
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
-        Dim AppPath As String = System.Diagnostics.Process.GetCurrentProcess.MainModule.FileName
+        Dim AppPath As String = Application.ExecutablePath
 
         Try
             ' إعادة تشغيل التطبيق
             System.Diagnostics.Process.Start(AppPath)
 
             ' إغلاق التطبيق الحالي
-            Me.Close()
+            Application.Exit()
         Catch ex As Exception
             MessageBox.Show("حدث خطأ عند إعادة تشغيل البرنامج: " & ex.Message, "خطأ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -452,14 +452,14 @@ Partial Public Class Form1
     ''' Restarts the program in the same way as Timer2.
     ''' </summary>
     Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
-        Dim AppPath As String = System.Diagnostics.Process.GetCurrentProcess.MainModule.FileName
+        Dim AppPath As String = Application.ExecutablePath
 
         Try
             ' إعادة تشغيل التطبيق
             System.Diagnostics.Process.Start(AppPath)
 
             ' إغلاق التطبيق الحالي
-            Me.Close()
+            Application.Exit()
         Catch ex As Exception
             MessageBox.Show("حدث خطأ عند إعادة تشغيل البرنامج: " & ex.Message, "خطأ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
