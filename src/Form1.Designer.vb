@@ -1899,6 +1899,14 @@ Partial Class Form1
         Me.PictureBox3.TabIndex = 5
         Me.PictureBox3.TabStop = False
         '
+        'RestToolStripMenuItem
+        '
+        Me.RestToolStripMenuItem.Name = "RestToolStripMenuItem"
+        Me.RestToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Alt) _
+            Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
+        Me.RestToolStripMenuItem.Size = New System.Drawing.Size(47, 24)
+        Me.RestToolStripMenuItem.Text = "rest"
+        '
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
@@ -1909,14 +1917,6 @@ Partial Class Form1
         Me.MenuStrip1.TabIndex = 12
         Me.MenuStrip1.Text = "MenuStrip1"
         Me.MenuStrip1.Visible = False
-        '
-        'RestToolStripMenuItem
-        '
-        Me.RestToolStripMenuItem.Name = "RestToolStripMenuItem"
-        Me.RestToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Alt) _
-            Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
-        Me.RestToolStripMenuItem.Size = New System.Drawing.Size(47, 24)
-        Me.RestToolStripMenuItem.Text = "rest"
         '
         'Label29
         '
