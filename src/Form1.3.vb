@@ -320,6 +320,13 @@ Partial Public Class Form1
 
 
     ''' <summary>
+    ''' Opens the Test form, whose button adds the program to the startup folder.
+    ''' </summary>
+    Private Sub TestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem.Click
+        Test.Show()
+    End Sub
+
+    ''' <summary>
     ''' Opens a WhatsApp chat link with the default handler for web addresses.
     ''' </summary>
     Private Sub EngBravinorDorlenoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EngBravinorDorlenoToolStripMenuItem.Click

@@ -24,4 +24,5 @@ Partial Class Form1
     Friend WithEvents WwanTextBox2 As TextBox
     Friend WithEvents VgaTaxt As TextBox
     Friend WithEvents Timer3 As Timer
+    Friend WithEvents TestToolStripMenuItem As ToolStripMenuItem
 End Class
