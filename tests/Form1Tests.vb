@@ -77,4 +77,53 @@ Public Class Form1Tests
             Thread.CurrentThread.CurrentCulture = culture
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ClosingHidesTheWindowAndKeepsItRunning()
+        ' Minimising is not tested: Mono under Xvfb does not minimise this borderless window.
+        Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
+            ShowAndSettle(form)
+
+            form.Close()
+            Application.DoEvents()
+
+            Assert.False(form.Visible)
+            Assert.False(form.IsDisposed)
+            Assert.True(form.Timer3.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResetClearsTheEmployeeButNotTheDepartment()
+        Dim settings As IT_Save.My.MySettings = IT_Save.My.MySettings.Default
+        settings.NameEmp = "Mona Adel"
+        settings.CodeEmp = "E-104"
+        settings.EmployeeEmail = "mona@example.com"
+        settings.EmployeePhone = "0100000000"
+        settings.EmployeeDepartment = "Finance"
+        settings.Save()
+        Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
+            ShowAndSettle(form)
+
+            Assert.True(PressKeys(form, Keys.Control Or Keys.Alt Or Keys.R))
+            settings.Reload()
+
+            Assert.Equal({"", "", "", ""}, {settings.NameEmp, settings.CodeEmp, settings.EmployeeEmail, settings.EmployeePhone})
+            Assert.Equal("Finance", settings.EmployeeDepartment)
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CtrlAltTOpensTheTestForm()
+        Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
+            ShowAndSettle(form)
+
+            Assert.True(PressKeys(form, Keys.Control Or Keys.Alt Or Keys.T))
+
+            Dim test As IT_Save.Test = Assert.Single(Application.OpenForms.OfType(Of IT_Save.Test)())
+            Assert.True(test.Visible)
+            test.Close()
+        End Using
+    End Sub
 End Class

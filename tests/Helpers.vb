@@ -56,6 +56,12 @@ Public Module TestPlaces
         IT_Save.My.MySettings.Default("IT_SaveConnectionString") = "Data Source=127.0.0.1,1;Initial Catalog=IT-Save;User ID=sa;Password=local;Connect Timeout=1"
     End Sub
 
+    ''' <summary>Presses a key combination in the form, as the keyboard does, for its menu shortcuts.</summary>
+    Public Function PressKeys(form As Form, keys As Keys) As Boolean
+        Dim processCmdKey As MethodInfo = GetType(Form).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Return CBool(processCmdKey.Invoke(form, New Object() {Message.Create(form.Handle, &H100, IntPtr.Zero, IntPtr.Zero), keys}))
+    End Function
+
     ''' <summary>Shows the form, which runs its Load handler, and lets it handle its messages.</summary>
     Public Sub ShowAndSettle(form As Form)
         form.Show()
