@@ -11,12 +11,7 @@ Public Class DatabaseTests
 
     Public Sub New()
         Environment.SetEnvironmentVariable("WMI_REPOSITORY", DataFile("wmi-two-disks.txt"))
-        Dim settings As IT_Save.My.MySettings = IT_Save.My.MySettings.Default
-        settings.NameEmp = "Mona Adel"
-        settings.CodeEmp = "E-104"
-        settings.EmployeePhone = "0100000000"
-        settings.EmployeeEmail = "mona@example.com"
-        settings.EmployeeDepartment = "Finance"
+        SetEmployee()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

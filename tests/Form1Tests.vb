@@ -95,12 +95,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ResetClearsTheEmployeeButNotTheDepartment()
+        SetEmployee()
         Dim settings As IT_Save.My.MySettings = IT_Save.My.MySettings.Default
-        settings.NameEmp = "Mona Adel"
-        settings.CodeEmp = "E-104"
-        settings.EmployeeEmail = "mona@example.com"
-        settings.EmployeePhone = "0100000000"
-        settings.EmployeeDepartment = "Finance"
         settings.Save()
         Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
             ShowAndSettle(form)

@@ -51,6 +51,16 @@ Public Module TestPlaces
         finder.Stop()
     End Function
 
+    ''' <summary>The registered employee of the tests, in the program's settings.</summary>
+    Public Sub SetEmployee()
+        Dim settings As IT_Save.My.MySettings = IT_Save.My.MySettings.Default
+        settings.NameEmp = "Mona Adel"
+        settings.CodeEmp = "E-104"
+        settings.EmployeePhone = "0100000000"
+        settings.EmployeeEmail = "mona@example.com"
+        settings.EmployeeDepartment = "Finance"
+    End Sub
+
     ''' <summary>Points the program's connection at a port on this machine where nothing listens.</summary>
     Public Sub UseUnreachableDatabase()
         IT_Save.My.MySettings.Default("IT_SaveConnectionString") = "Data Source=127.0.0.1,1;Initial Catalog=IT-Save;User ID=sa;Password=local;Connect Timeout=1"

@@ -12,7 +12,7 @@ Public Class UpdateTests
     Private ReadOnly batch As String = Path.Combine(Application.StartupPath, "update.bat")
 
     Public Sub New()
-        IT_Save.My.MySettings.Default.NameEmp = "Mona Adel"
+        SetEmployee()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
