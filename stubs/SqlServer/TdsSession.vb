@@ -32,10 +32,7 @@ Public Class TdsSession
                     Case SqlBatch : AnswerBatch(message)
                     Case Rpc : AnswerRpc(message)
                     Case Attention : Send(Done(New TokenWriter(), DoneAttention, 0, 0))
-                    Case Else
-                        Dim reply As New TokenWriter()
-                        WriteError(reply, "TDS message type " & type & " is not supported by the stand-in")
-                        Send(Done(reply, DoneError, 0, 0))
+                    Case Else : SendError("TDS message type " & type & " is not supported by the stand-in")
                 End Select
             End While
         Catch ex As IOException
@@ -165,9 +162,7 @@ Public Class TdsSession
         End If
         reader.UShort2()
         If Not String.Equals(procedure, "sp_executesql", StringComparison.OrdinalIgnoreCase) Then
-            Dim failure As New TokenWriter()
-            WriteError(failure, "Only sp_executesql is supported by the stand-in")
-            Send(Done(failure, DoneError, 0, 0))
+            SendError("Only sp_executesql is supported by the stand-in")
             Return
         End If
         Dim values As New List(Of KeyValuePair(Of String, Object))
@@ -178,9 +173,7 @@ Public Class TdsSession
                 values.Add(New KeyValuePair(Of String, Object)(name, reader.Value()))
             End While
         Catch ex As NotSupportedException
-            Dim failure As New TokenWriter()
-            WriteError(failure, ex.Message)
-            Send(Done(failure, DoneError, 0, 0))
+            SendError(ex.Message)
             Return
         End Try
         Dim parameters As New Dictionary(Of String, Object)
@@ -239,6 +232,13 @@ Public Class TdsSession
         reply.Bytes(BitConverter.GetBytes(rowCount))
         Return reply
     End Function
+
+    ''' <summary>Answers a request the stand-in can't take with an ERROR token.</summary>
+    Private Sub SendError(text As String)
+        Dim reply As New TokenWriter()
+        WriteError(reply, text)
+        Send(Done(reply, DoneError, 0, 0))
+    End Sub
 
     Private Shared Sub WriteError(reply As TokenWriter, text As String)
         Dim failure As New TokenWriter()
