@@ -479,6 +479,9 @@ Partial Public Class Form1
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                ' Mono's NotifyIcon does not join the container it is made with; left to its finalizer,
+                ' a shown tray icon keeps the ending process spinning or crashes it.
+                NotifyIcon1.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

@@ -94,6 +94,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ExitTakesTheTrayIconDownWithTheWindow()
+        ' Left to its finalizer, a shown tray icon keeps the ending process spinning under Mono, or crashes it.
+        Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
+            ShowAndSettle(form)
+            Dim iconDisposed As Boolean = False
+            AddHandler form.NotifyIcon1.Disposed, Sub() iconDisposed = True
+
+            form.Button13.PerformClick()
+            Application.DoEvents()
+
+            Assert.True(form.IsDisposed)
+            Assert.True(iconDisposed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ResetClearsTheEmployeeButNotTheDepartment()
         SetEmployee()
         Dim settings As IT_Save.My.MySettings = IT_Save.My.MySettings.Default
