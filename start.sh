@@ -26,5 +26,6 @@ python3 -m http.server --bind 127.0.0.1 14331 --directory update-server >/dev/nu
 helpers+=($!)
 sleep 1
 
-mono "$program" "$@"
+# The first copy may restart itself and end with any status; the stand-ins stay for the new one.
+mono "$program" "$@" || true
 while pgrep -f -- "$program" >/dev/null; do sleep 2; done
