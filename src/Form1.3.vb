@@ -253,7 +253,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same day count as Button12, shown in DateCount and Label28 rather than a message box.
+    ''' Same day count as Button12, from the dd/MM/yyyy date the program writes, shown in DateCount
+    ''' and Label28 rather than a message box.
     ''' </summary>
     Private Sub Button14_Click_1(sender As Object, e As EventArgs) Handles Button14.Click
         Try
@@ -264,17 +265,17 @@ Partial Public Class Form1
             End If
 
             ' تحويل سلسلة النص إلى DateTime
-            Dim lastCheckDate As DateTime = Convert.ToDateTime(LastCheckDateTextBox.Text)
+            Dim lastCheckDate As DateTime = DateTime.ParseExact(LastCheckDateTextBox.Text, "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
             ' الحصول على تاريخ اليوم
-            Dim today As DateTime = DateTime.Today.ToString("dd/MM/yyyy")
+            Dim today As DateTime = DateTime.Today
 
             ' حساب الفرق بين التاريخين
             Dim difference As TimeSpan = today - lastCheckDate
 
             ' عرض الفرق بالأيام في مربع نصي مخصص
             Dim daysDifference As Integer = CType(difference.TotalDays, Integer)
-            Label28.Text = today
+            Label28.Text = today.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
             DateCount.Text = daysDifference.ToString()
 
         Catch ex As FormatException

@@ -1,6 +1,3 @@
-Imports System.Globalization
-Imports System.Threading
-
 Public Class Form1Tests
     Implements IDisposable
 
@@ -57,25 +54,24 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub DayCountShowsTheDaysSinceTheLastCheck()
-        ' The program reads its dates with the laptop's own culture, which is day-first.
-        Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-GB")
-        Try
-            Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
-                ShowAndSettle(form)
-                form.LastCheckDateTextBox.Text = DateTime.Today.AddDays(-3).ToString("dd/MM/yyyy")
+    <Theory>
+    <InlineData("en-GB")>
+    <InlineData("en-US")>
+    Public Sub DayCountShowsTheDaysSinceTheLastCheck(cultureName As String)
+        ' The program writes its dates as dd/MM/yyyy, and the count holds on a month-first laptop too.
+        WithCulture(cultureName,
+            Sub()
+                Using boxes As New MessageBoxCloser(), form As New IT_Save.Form1()
+                    ShowAndSettle(form)
+                    form.LastCheckDateTextBox.Text = DateTime.Today.AddDays(-3).ToString("dd/MM/yyyy")
 
-                form.Button14.PerformClick()
+                    form.Button14.PerformClick()
 
-                Assert.Equal("3", form.DateCount.Text)
-                Assert.Equal(DateTime.Today.ToString("dd/MM/yyyy"), form.Label28.Text)
-                Assert.Empty(boxes.Shown)
-            End Using
-        Finally
-            Thread.CurrentThread.CurrentCulture = culture
-        End Try
+                    Assert.Equal("3", form.DateCount.Text)
+                    Assert.Equal(DateTime.Today.ToString("dd/MM/yyyy"), form.Label28.Text)
+                    Assert.Empty(boxes.Shown)
+                End Using
+            End Sub)
     End Sub
 
     <Fact>

@@ -72,6 +72,17 @@ Public Module TestPlaces
         Return CBool(processCmdKey.Invoke(form, New Object() {Message.Create(form.Handle, &H100, IntPtr.Zero, IntPtr.Zero), keys}))
     End Function
 
+    ''' <summary>Runs the action with the culture of that name on this thread, as on a laptop set to it.</summary>
+    Public Sub WithCulture(name As String, action As Action)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>Shows the form, which runs its Load handler, and lets it handle its messages.</summary>
     Public Sub ShowAndSettle(form As Form)
         form.Show()
