@@ -110,9 +110,9 @@ Partial Public Class Form1
                     EmployeePhoneTextBox.Text = My.Settings.EmployeePhone
                     EmployeeEmailTextBox.Text = My.Settings.EmployeeEmail
                     EmployeeDepartmentTextBox.Text = My.Settings.EmployeeDepartment
-                    DateReceiptTextBox.Text = DateTime.Today.ToString("dd/MM/yyyy")
-                    FirestCheckDateTextBox.Text = DateTime.Today.ToString("dd/MM/yyyy")
-                    LastCheckDateTextBox.Text = DateTime.Today.ToString("dd/MM/yyyy")
+                    DateReceiptTextBox.Text = DateTime.Today.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+                    FirestCheckDateTextBox.Text = DateTime.Today.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+                    LastCheckDateTextBox.Text = DateTime.Today.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
                     LaptopBrandTextBox.Text = LaptopBTextBox.Text
                     LaptopNameTextBox.Text = LaptopNameText.Text
                     LaptopUserTextBox.Text = UserNameText.Text
@@ -164,7 +164,7 @@ Partial Public Class Form1
                         EmployeePhoneTextBox01.Text = My.Settings.EmployeePhone
                         EmployeeEmailTextBox01.Text = My.Settings.EmployeeEmail
                         EmployeeDepartmentTextBox01.Text = My.Settings.EmployeeDepartment
-                        LastCheckDateTextBox01.Text = DateTime.Today.ToString("dd/MM/yyyy")
+                        LastCheckDateTextBox01.Text = DateTime.Today.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
                         LaptopBrandTextBox01.Text = LaptopBTextBox.Text
                         LaptopNameTextBox01.Text = LaptopNameText.Text
                         LaptopUserTextBox01.Text = UserNameText.Text
@@ -184,7 +184,7 @@ Partial Public Class Form1
                         Me.LaptopCheckBindingSource1.EndEdit()
                         Me.TableAdapterManager1.UpdateAll(Me._IT_SaveDataSet1)
 
-                        LastCheckDateTextBox.Text = DateTime.Today.ToString("dd/MM/yyyy")
+                        LastCheckDateTextBox.Text = DateTime.Today.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
                         Me.ValidateChildren()
                         Me.LaptopsBindingSource.EndEdit()
                         Me.TableAdapterManager.UpdateAll(Me._IT_SaveDataSet)

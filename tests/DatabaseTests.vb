@@ -58,12 +58,15 @@ Public Class DatabaseTests
         Assert.Empty(New LaptopCheckTableAdapter().GetData())
     End Sub
 
-    <Fact>
-    Public Sub LoadTwoOrMoreDaysAfterTheLastCheckRecordsACheck()
-        LoadForm1()
+    <Theory>
+    <InlineData("en-GB")>
+    <InlineData("de-DE")>
+    Public Sub LoadTwoOrMoreDaysAfterTheLastCheckRecordsACheck(cultureName As String)
+        ' A laptop whose culture writes dates with another separator still stores dd/MM/yyyy.
+        WithCulture(cultureName, Sub() LoadForm1())
         SetLastCheckDate(DateTime.Today.AddDays(-3).ToString("dd/MM/yyyy"))
 
-        LoadForm1()
+        WithCulture(cultureName, Sub() LoadForm1())
 
         Dim check As IT_Save._IT_SaveDataSet.LaptopCheckRow = Assert.Single(New LaptopCheckTableAdapter().GetData())
         Assert.Equal({"Mona Adel", "TEST-SERIAL-1", "12 GB", "No", today},
