@@ -67,7 +67,7 @@ Partial Friend NotInheritable Class MySettings
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
      Global.System.Configuration.DefaultSettingValueAttribute("Data Source=db-server.example\SQLEXPRESS;Initial Catalog=IT-Save;Persist Security "& _ 
-        "Info=True;User ID=sa;Password=<password>;TrustServerCertificate=True")>  _
+        "Info=True;User ID=sa;Password=<password>;TrustServerCertificate=False")>  _
     Public ReadOnly Property IT_SaveConnectionString() As String
         Get
             Return CType(Me("IT_SaveConnectionString"),String)
