@@ -261,7 +261,7 @@ Partial Public Class Form1
                                              $"timeout /t 2{Environment.NewLine}" &
                                              $"ren ""{oldFilePath}"" ""IT-Save.bak""{Environment.NewLine}" &
                                              $"move ""{newFilePath}"" ""{oldFilePath}""{Environment.NewLine}" &
-                                             $"del ""IT-Save.bak""{Environment.NewLine}" &
+                                             $"del ""{Path.Combine(Application.StartupPath, "IT-Save.bak")}""{Environment.NewLine}" &
                                              $"start """" ""{oldFilePath}""{Environment.NewLine}" &
                                              $"del ""{updateBatPath}"""
                 File.WriteAllText(updateBatPath, batchContent)
