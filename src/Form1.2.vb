@@ -207,7 +207,7 @@ Partial Public Class Form1
             ' حفظ الصورة في مسار مؤقت
             bmp.Save(tempPath, Drawing.Imaging.ImageFormat.Bmp)
             ' تغيير خلفية سطح المكتب
-            SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, tempPath, 1 Or 2)
+            SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, tempPath, SPIF_UPDATEINIFILE Or SPIF_SENDCHANGE)
             ' حذف الصورة المؤقتة بعد تغيير الخلفية إذا لزم الأمر
             IO.File.Delete(tempPath)
         End If
