@@ -144,14 +144,14 @@ Partial Public Class Form1
             SerialHard.Text = hardInfoBuilder.ToString()
             '--------------------------------------------------------------------------------------------------------------------------------------
             'CPU
-            Dim cpuInformation1 As ManagementObjectCollection
-            Dim cpuSearcher2 As New ManagementObjectSearcher("SELECT * FROM Win32_Processor")
-            cpuInformation1 = cpuSearcher2.Get()
+            Dim cpuSerialInformation As ManagementObjectCollection
+            Dim cpuSerialSearcher As New ManagementObjectSearcher("SELECT * FROM Win32_Processor")
+            cpuSerialInformation = cpuSerialSearcher.Get()
 
             Dim cpuInfoBuilder As New StringBuilder()
 
             ' A processor without ProcessorId still adds an empty line, one per processor.
-            For Each obj As ManagementObject In cpuInformation1
+            For Each obj As ManagementObject In cpuSerialInformation
                 ' استخراج الرقم التسلسلي
                 Dim processorId As String = ""
 
