@@ -17,6 +17,7 @@ Public Class OtherFormTests
             End Using
         Finally
             Environment.CurrentDirectory = before
+            Directory.Delete(folder, True)
         End Try
     End Sub
 
